@@ -118,7 +118,7 @@ Partial Class frmDensidad
         Me.Label11.AutoSize = True
         Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label11.ForeColor = System.Drawing.Color.Teal
-        Me.Label11.Location = New System.Drawing.Point(285, 39)
+        Me.Label11.Location = New System.Drawing.Point(271, 39)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(78, 29)
         Me.Label11.TabIndex = 6
@@ -129,7 +129,7 @@ Partial Class frmDensidad
         Me.Label12.AutoSize = True
         Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label12.ForeColor = System.Drawing.Color.Teal
-        Me.Label12.Location = New System.Drawing.Point(285, 10)
+        Me.Label12.Location = New System.Drawing.Point(271, 10)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(78, 29)
         Me.Label12.TabIndex = 5

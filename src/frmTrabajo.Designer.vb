@@ -100,7 +100,7 @@ Partial Class frmTrabajo
         Me.Label8.AutoSize = True
         Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label8.ForeColor = System.Drawing.Color.Teal
-        Me.Label8.Location = New System.Drawing.Point(289, 130)
+        Me.Label8.Location = New System.Drawing.Point(271, 130)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(50, 29)
         Me.Label8.TabIndex = 10
@@ -111,7 +111,7 @@ Partial Class frmTrabajo
         Me.Label9.AutoSize = True
         Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label9.ForeColor = System.Drawing.Color.Teal
-        Me.Label9.Location = New System.Drawing.Point(289, 101)
+        Me.Label9.Location = New System.Drawing.Point(271, 101)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(50, 29)
         Me.Label9.TabIndex = 9
@@ -122,7 +122,7 @@ Partial Class frmTrabajo
         Me.Label10.AutoSize = True
         Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label10.ForeColor = System.Drawing.Color.Teal
-        Me.Label10.Location = New System.Drawing.Point(289, 68)
+        Me.Label10.Location = New System.Drawing.Point(271, 68)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(50, 29)
         Me.Label10.TabIndex = 8
@@ -133,7 +133,7 @@ Partial Class frmTrabajo
         Me.Label11.AutoSize = True
         Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label11.ForeColor = System.Drawing.Color.Teal
-        Me.Label11.Location = New System.Drawing.Point(289, 39)
+        Me.Label11.Location = New System.Drawing.Point(271, 39)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(50, 29)
         Me.Label11.TabIndex = 7
@@ -144,7 +144,7 @@ Partial Class frmTrabajo
         Me.Label12.AutoSize = True
         Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label12.ForeColor = System.Drawing.Color.Teal
-        Me.Label12.Location = New System.Drawing.Point(289, 10)
+        Me.Label12.Location = New System.Drawing.Point(271, 10)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(22, 29)
         Me.Label12.TabIndex = 6
