@@ -21,13 +21,18 @@ Public Class ConverterTests
         Return form.Controls.Find(name, True)(0)
     End Function
 
-    ' Clicks the menu button, then types the number, picks the unit and presses OK in the window it opened.
-    Private Shared Function Convert(button As String, formName As String, number As String, unit As String) As Form
-        CType(Find(ShowMenu(), button), Button).PerformClick()
-        Dim form = Application.OpenForms(formName)
+    ' Types the number, picks the unit and presses OK.
+    Private Shared Sub Enter(form As Form, number As String, unit As String)
         Find(form, "txtNum").Text = number
         CType(Find(form, "cboUnits"), ComboBox).SelectedItem = unit
         CType(Find(form, "cmdOk"), Button).PerformClick()
+    End Sub
+
+    ' Clicks the menu button, then converts in the window it opened.
+    Private Shared Function Convert(button As String, formName As String, number As String, unit As String) As Form
+        CType(Find(ShowMenu(), button), Button).PerformClick()
+        Dim form = Application.OpenForms(formName)
+        Enter(form, number, unit)
         Return form
     End Function
 
@@ -133,9 +138,7 @@ Public Class ConverterTests
         Dim form = Convert("cmdTemperatura", "frmTemperatura", "100", "°C")
         AssertRows(form, 100, 212, 373.15)
         ' °F and K are offsets from °C as well as factors.
-        Find(form, "txtNum").Text = "-40"
-        CType(Find(form, "cboUnits"), ComboBox).SelectedItem = "°F"
-        CType(Find(form, "cmdOk"), Button).PerformClick()
+        Enter(form, "-40", "°F")
         AssertRows(form, -40, -40, 233.15)
         AssertNuevo(form, 3)
     End Sub
