@@ -1,11 +1,8 @@
 Public Class frmFuerza
     Private Sub cmdOk_Click(sender As Object, e As EventArgs) Handles cmdOk.Click
-        Dim str As String
-        str = cboUnits.Text
-
         ' Each case must match a combo item text exactly; renaming an item in the designer skips
         ' its case, and with no unit picked nothing changes.
-        Select Case str
+        Select Case cboUnits.Text
             Case "Newtons(N)"
                 ' Val reads only the leading number with a period as decimal point, so "2,5" gives
                 ' 2 and text gives 0. Rows go N, D, kp, ozf, lbf.
